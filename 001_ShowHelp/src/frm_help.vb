@@ -288,6 +288,7 @@ Public Class frm_help
             ' Choosing voice help always resets the language to Marathi. The user can still pick
             ' another language before pressing Show.
             rdo_marathi.Checked = True
+            fill_Voicethelptopics()
         End If
     End Sub
 End Class

@@ -9,6 +9,7 @@ dotnet stubs/WebServiceUpdateStub/bin/Debug/net10.0/WebServiceUpdateStub.dll --u
 stub=$!
 trap 'kill $stub' EXIT
 for i in $(seq 100); do (exec 3<>/dev/tcp/localhost/5123) 2>/dev/null && break; sleep 0.2; done
+kill -0 $stub
 export MONO_IOMAP=all
 cd tests/bin/Debug/net48
 timeout 1800 xvfb-run -a mono xunit.console.exe Tests.dll -parallel none -noappdomain

@@ -126,7 +126,7 @@ Partial Class Frm_Confirm
         Me.Controls.Add(Me.Panel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Frm_Confirm"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Frm_Confirm"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()

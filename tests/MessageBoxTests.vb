@@ -95,5 +95,7 @@ Public Class MessageBoxTests
         Assert.Equal("hao,naahI,rdd kra", seen)
         Pressing(Function(d) d.btn_no, Function() box.show_message("Delete?", "Sales", "English", regional, 2, "QUS"))
         Assert.Equal("Yes,No,Cancel", seen)
+        Assert.Equal(box.Label2.Font, Dialog.Label2.Font)
+        Assert.Equal(box.btn_no.Font, Dialog.btn_no.Font)
     End Sub
 End Class

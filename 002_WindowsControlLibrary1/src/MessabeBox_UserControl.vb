@@ -93,14 +93,20 @@ Public Class MessabeBox_UserControl
             Form1.btn_Cancel.Font = form_font
           
         Else
-            ' Copies this control's designer labels back, so an English call replaces regional
-            ' labels left by an earlier call.
+            ' Copies this control's designer labels and fonts back, so an English call replaces
+            ' regional labels and fonts left by an earlier call.
             Form1.Text = Caption
             Form1.Label2.Text = text
             Form1.btn_ok.Text = btn_ok.Text
             Form1.btn_yes.Text = btn_yes.Text
             Form1.btn_no.Text = btn_no.Text
             Form1.btn_Cancel.Text = btn_cancel.Text
+
+            Form1.Label2.Font = Label2.Font
+            Form1.btn_ok.Font = btn_ok.Font
+            Form1.btn_yes.Font = btn_yes.Font
+            Form1.btn_no.Font = btn_no.Font
+            Form1.btn_Cancel.Font = btn_cancel.Font
 
         End If
 

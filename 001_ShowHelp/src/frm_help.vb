@@ -201,7 +201,7 @@ Public Class frm_help
         ' alphabetically, not in the order they are added here.
         Me.cmb_helpTopics.Sorted = True
     End Sub
-    Private Sub fill_Voicethelptopics()
+    Private Sub fill_voicehelptopics()
         ' The voice names here, after trimming (and with spaces removed for Marathi), must match
         ' the .wmv file names under Help\VoiceHelp\<language>.
         Me.cmb_helpTopics.Items.Clear()
@@ -288,7 +288,7 @@ Public Class frm_help
             ' Choosing voice help always resets the language to Marathi. The user can still pick
             ' another language before pressing Show.
             rdo_marathi.Checked = True
-            fill_Voicethelptopics()
+            fill_voicehelptopics()
         End If
     End Sub
 End Class

@@ -79,13 +79,13 @@ Public Class frm_help
         If Me.rdo_texthelp.Checked = True Then
             If Me.rdo_marathi.Checked = True Then
                 lang = "Marathi"
-                getHelpFileName = Application.StartupPath.ToString + "/Help/TorriRex24CaratJewel_Marathi.chm"
+                getHelpFileName = Application.StartupPath + "/Help/TorriRex24CaratJewel_Marathi.chm"
             ElseIf Me.rdo_hindi.Checked = True Then
                 lang = "Hindi"
-                getHelpFileName = Application.StartupPath.ToString + "/Help/TorriRex24CaratJewel_Hindi.chm"
+                getHelpFileName = Application.StartupPath + "/Help/TorriRex24CaratJewel_Hindi.chm"
             ElseIf Me.rdo_english.Checked = True Then
                 lang = "English"
-                getHelpFileName = Application.StartupPath.ToString + "/Help/TorriRex24CaratJewel_Eng.chm"
+                getHelpFileName = Application.StartupPath + "/Help/TorriRex24CaratJewel_Eng.chm"
             End If
             ' If the file is missing, the user gets a message and nothing opens. The form stays
             ' open so another choice can be made.
@@ -98,11 +98,11 @@ Public Class frm_help
             If Me.rdo_marathi.Checked = True Then
                 ' Only the Marathi path has its spaces removed. "Getting Started" gives
                 ' "Marathi\GettingStarted.wmv", but English gives "English\Getting Started.wmv".
-                getHelpFileName = Application.StartupPath.ToString + "\Help\VoiceHelp\Marathi\" + Trim(cmb_helpTopics.Text).Replace(" ", "") + ".wmv"
+                getHelpFileName = Application.StartupPath + "\Help\VoiceHelp\Marathi\" + Trim(cmb_helpTopics.Text).Replace(" ", "") + ".wmv"
             ElseIf Me.rdo_hindi.Checked = True Then
-                getHelpFileName = Application.StartupPath.ToString + "\Help\VoiceHelp\Hindi\" + Trim(cmb_helpTopics.Text) + ".wmv"
+                getHelpFileName = Application.StartupPath + "\Help\VoiceHelp\Hindi\" + Trim(cmb_helpTopics.Text) + ".wmv"
             ElseIf Me.rdo_english.Checked = True Then
-                getHelpFileName = Application.StartupPath.ToString + "\Help\VoiceHelp\English\" + Trim(cmb_helpTopics.Text) + ".wmv"
+                getHelpFileName = Application.StartupPath + "\Help\VoiceHelp\English\" + Trim(cmb_helpTopics.Text) + ".wmv"
             End If
             If Not IO.File.Exists(getHelpFileName) Then
                 MessageBox.Show("Help File not found", "TorriRex 24CaratJewel Ver.3.0", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -23,6 +23,13 @@ Module Module1
         End Get
     End Property
 
+    ' Where Start1.Download puts the release file, and ReplaceDownloadedFile takes it from.
+    Public ReadOnly Property DownloadedFile() As String
+        Get
+            Return Path.Combine(DownloadFolder, ReleaseFile)
+        End Get
+    End Property
+
     Public Sub ScreenResolution()
         intX = Screen.PrimaryScreen.WorkingArea.Right
         intY = Screen.PrimaryScreen.WorkingArea.Bottom
@@ -33,7 +40,7 @@ Module Module1
     ''' records the latest version as the installed one.
     ''' </summary>
     Public Sub ReplaceDownloadedFile()
-        File.Copy(Path.Combine(DownloadFolder, ReleaseFile), Path.Combine(Application.StartupPath, ReleaseFile), True)
+        File.Copy(DownloadedFile, Path.Combine(Application.StartupPath, ReleaseFile), True)
         My.Settings.InstalledVersion = LatestExe
         My.Settings.Save()
     End Sub

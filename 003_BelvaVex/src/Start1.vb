@@ -5,7 +5,7 @@ Public Class Start1
     Public Sub Download()
         IO.Directory.CreateDirectory(DownloadFolder)
         Using client As New Net.WebClient()
-            client.DownloadFile(ReleaseAddress, IO.Path.Combine(DownloadFolder, ReleaseFile))
+            client.DownloadFile(ReleaseAddress, DownloadedFile)
         End Using
     End Sub
 End Class
